@@ -30,4 +30,14 @@ Public Class Form1Tests
         form.Close()
         Assert.Empty(Stored("NameK"))
     End Sub
+
+    <Fact>
+    Public Sub ANameLongerThanItsColumnIsRefusedAndTheListStillLoads()
+        Dim form As New Factor.Form1
+        form.Show()
+        AddLine(form, "قلم", "3", "عدد", "1500")
+        Assert.ThrowsAny(Of Exception)(Sub() AddLine(form, New String("x"c, 51), "1", "عدد", "1500"))
+        form.Close()
+        Assert.Equal(New String() {"قلم"}, Stored("NameK"))
+    End Sub
 End Class
