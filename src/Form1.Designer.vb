@@ -66,6 +66,7 @@ Partial Class Form1
         'NameK
         '
         Me.NameK.Location = New System.Drawing.Point(280, 12)
+        Me.NameK.MaxLength = 50
         Me.NameK.Name = "NameK"
         Me.NameK.Size = New System.Drawing.Size(190, 20)
         Me.NameK.TabIndex = 0
@@ -73,6 +74,7 @@ Partial Class Form1
         'Tedad
         '
         Me.Tedad.Location = New System.Drawing.Point(280, 42)
+        Me.Tedad.MaxLength = 50
         Me.Tedad.Name = "Tedad"
         Me.Tedad.Size = New System.Drawing.Size(190, 20)
         Me.Tedad.TabIndex = 1
@@ -80,6 +82,7 @@ Partial Class Form1
         'Vahed
         '
         Me.Vahed.Location = New System.Drawing.Point(280, 72)
+        Me.Vahed.MaxLength = 50
         Me.Vahed.Name = "Vahed"
         Me.Vahed.Size = New System.Drawing.Size(190, 20)
         Me.Vahed.TabIndex = 2
@@ -87,6 +90,7 @@ Partial Class Form1
         'Fi
         '
         Me.Fi.Location = New System.Drawing.Point(280, 102)
+        Me.Fi.MaxLength = 50
         Me.Fi.Name = "Fi"
         Me.Fi.Size = New System.Drawing.Size(190, 20)
         Me.Fi.TabIndex = 3
