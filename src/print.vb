@@ -3,8 +3,8 @@ Public Class Print
 
     Private Sub Print_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        Dim wd As New Crystal1
-        CrystalReportViewer1.ReportSource = wd
+        Dim report As New Crystal1
+        CrystalReportViewer1.ReportSource = report
         CrystalReportViewer1.RefreshReport()
         ' Zoom is applied only after the report has loaded.
         CrystalReportViewer1.Zoom(85)
